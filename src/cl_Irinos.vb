@@ -204,7 +204,7 @@ Public Class cl_Irinos
                 Case E_MSC_OPCODES.opcRS
                     ' The read static request carries a single 0 byte.
                     Marshal.WriteByte(pucSndBufferStatic, 0)
-                    If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcRS, 1, CUInt(CInt(pucSndBufferStatic)), MSC_BUF_SIZE_STATIC) <> 0 Then
+                    If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcRS, 1, pucSndBufferStatic, MSC_BUF_SIZE_STATIC) <> 0 Then
                         bResult = False
                     Else
                         If F_MSC_SetNotificationMessage(pDevice, E_MSC_OPCODES.opcRS, pWindowsHandle, WM_USER, 10, 10) <> 0 Then
@@ -225,7 +225,7 @@ Public Class cl_Irinos
                         aucBuffer(i) = 0
                     Next
                     Marshal.Copy(aucBuffer, 0, pucSndBufferBitIO, 64)
-                    If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcBIO, ulSendSize, CUInt(CInt(pucSndBufferBitIO)), MSC_BUF_SIZE_BITIO) <> 0 Then
+                    If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcBIO, ulSendSize, pucSndBufferBitIO, MSC_BUF_SIZE_BITIO) <> 0 Then
                         bResult = False
                     Else
                         If F_MSC_SetNotificationMessage(pDevice, E_MSC_OPCODES.opcBIO, pWindowsHandle, WM_USER, 30, 30) <> 0 Then bResult = False
@@ -234,7 +234,7 @@ Public Class cl_Irinos
                 Case E_MSC_OPCODES.opcRHS
                     ' The hardware status request carries the single byte 2.
                     Marshal.WriteByte(pucSndBufferHardStat, 2)
-                    If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcRHS, 1, CUInt(CInt(pucSndBufferHardStat)), MSC_BUF_SIZE_HARDSTAT) <> 0 Then
+                    If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcRHS, 1, pucSndBufferHardStat, MSC_BUF_SIZE_HARDSTAT) <> 0 Then
                         bResult = False
                     Else
                         If F_MSC_SetNotificationMessage(pDevice, E_MSC_OPCODES.opcRHS, pWindowsHandle, WM_USER, 40, 40) <> 0 Then bResult = False
@@ -299,7 +299,7 @@ Public Class cl_Irinos
             ulSendSize = CUInt(aucSendData.Length)
             If ulSendSize > MSC_BUF_SIZE_WRITECMD Then ulSendSize = MSC_BUF_SIZE_WRITECMD
             Marshal.Copy(aucSendData, 0, pucSndBufferCmd, CInt(ulSendSize))
-            If F_MSC_WriteCommand(pDevice, eOpcode, ulSendSize, CUInt(CInt(pucSndBufferCmd)), MSC_BUF_SIZE_WRITECMD, CUInt(CInt(pucRcvBufferCmd)), pulReceiveSize, 500) = 0 Then
+            If F_MSC_WriteCommand(pDevice, eOpcode, ulSendSize, pucSndBufferCmd, MSC_BUF_SIZE_WRITECMD, pucRcvBufferCmd, pulReceiveSize, 500) = 0 Then
                 bResult = True
                 If pulReceiveSize > aucReceiveData.Length Then pulReceiveSize = CUInt(aucReceiveData.Length)
                 Marshal.Copy(pucRcvBufferCmd, aucReceiveData, 0, CInt(pulReceiveSize))
@@ -325,7 +325,7 @@ Public Class cl_Irinos
         ulSendSize = CUInt(aucSendData.Length)
         If ulSendSize > MSC_BUF_SIZE_WRITECMD Then ulSendSize = MSC_BUF_SIZE_WRITECMD
         Marshal.Copy(aucSendData, 0, pucSndBufferCmd, CInt(ulSendSize))
-        If F_MSC_WriteCommand(pDevice, eOpcode, ulSendSize, CUInt(CInt(pucSndBufferCmd)), MSC_BUF_SIZE_WRITECMD, CUInt(CInt(pucRcvBufferCmd)), ulReceiveSize, 500) = 0 Then
+        If F_MSC_WriteCommand(pDevice, eOpcode, ulSendSize, pucSndBufferCmd, MSC_BUF_SIZE_WRITECMD, pucRcvBufferCmd, ulReceiveSize, 500) = 0 Then
             bResult = True
             Marshal.Copy(pucRcvBufferCmd, aucReceiveData, 0, CInt(ulReceiveSize))
             str = System.Text.Encoding.ASCII.GetString(aucReceiveData)
@@ -347,7 +347,7 @@ Public Class cl_Irinos
             If ulNChannels > MAX_DYN_CHANNELS Then ulNChannels = MAX_DYN_CHANNELS
             ' Recorded before the setup call, so the size is kept even when setup fails.
             aulDynBytesPerChannel(ulIndex) = CUInt(ulMaxMeasValues * 4)
-            If F_MSC_SetupExtendedDynamicChannel(pDevice, eOpcode, CByte(ulNChannels), 1, CUInt(CInt(pucDummy))) = 0 Then
+            If F_MSC_SetupExtendedDynamicChannel(pDevice, eOpcode, CByte(ulNChannels), 1, pucDummy) = 0 Then
                 bResult = True
                 For i As Long = 0 To 31
                     If apucValBufDyn(ulIndex, i) <> IntPtr.Zero Then Marshal.FreeHGlobal(apucValBufDyn(ulIndex, i))
@@ -358,7 +358,7 @@ Public Class cl_Irinos
                 aulDynBytesPerChannel(ulIndex) = CUInt(ulMaxMeasValues * 4)
                 For ucChannel As Byte = 0 To CByte(ulNChannels - 1)
                     If bResult Then
-                        If F_MSC_AttachSubChannelBuffer(pDevice, eOpcode, ucChannel, aulDynBytesPerChannel(ulIndex), CUInt(CInt(apucValBufDyn(ulIndex, ucChannel)))) <> 0 Then bResult = False
+                        If F_MSC_AttachSubChannelBuffer(pDevice, eOpcode, ucChannel, aulDynBytesPerChannel(ulIndex), apucValBufDyn(ulIndex, ucChannel)) <> 0 Then bResult = False
                     End If
                 Next
             End If

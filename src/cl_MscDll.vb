@@ -2,7 +2,7 @@ Imports System.Runtime.InteropServices.Marshal
 
 ''' <summary>
 ''' Declarations for MSCDLL.DLL. Functions return 0 (MSC_STATUS_SUCCESS) on success. Device handles
-''' and buffer addresses are passed as UInt32.
+''' are passed as UInt32 and buffer addresses as IntPtr.
 ''' </summary>
 Public Class cl_MscDll
 
@@ -52,14 +52,14 @@ Public Class cl_MscDll
     Public Declare Function F_MSC_SetNotificationMessage Lib "MSCDLL.DLL" Alias "MSC_SetNotificationMessage" (ByVal Handle As UInt32, ByVal OpCode As Int32, ByVal hWnd As IntPtr, ByVal MsgCode As UInt32, ByVal wParam As UInt32, ByVal lParam As UInt32) As UInt32
     Public Declare Function F_MSC_Start Lib "MSCDLL.DLL" Alias "MSC_Start" (ByVal Handle As UInt32, ByVal SndPeriod As UInt32, ByVal DisconnectTimeout As UInt32, ByVal RetryCount As UInt32, ByVal RespondsTimeout As UInt32) As UInt32
     Public Declare Function F_MSC_Stop Lib "MSCDLL.DLL" Alias "MSC_Stop" (ByVal Handle As UInt32) As UInt32
-    Public Declare Function F_MSC_WriteCommand Lib "MSCDLL.DLL" Alias "MSC_WriteCommand" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal SndBufferSize As UInt32, ByVal pucBuffer As UInt32, ByVal RcvBufferSize As UInt32, ByVal pucRcvBuffer As UInt32, ByRef BytesReceived As UInt32, ByVal Timeout As UInt32) As UInt32
-    Public Declare Function F_MSC_SetupStaticChannel Lib "MSCDLL.DLL" Alias "MSC_SetupStaticChannel" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal SndBufferSize As UInt32, ByVal pucSndBuffer As UInt32, ByVal RcvBufferSize As UInt32) As UInt32
+    Public Declare Function F_MSC_WriteCommand Lib "MSCDLL.DLL" Alias "MSC_WriteCommand" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal SndBufferSize As UInt32, ByVal pucBuffer As IntPtr, ByVal RcvBufferSize As UInt32, ByVal pucRcvBuffer As IntPtr, ByRef BytesReceived As UInt32, ByVal Timeout As UInt32) As UInt32
+    Public Declare Function F_MSC_SetupStaticChannel Lib "MSCDLL.DLL" Alias "MSC_SetupStaticChannel" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal SndBufferSize As UInt32, ByVal pucSndBuffer As IntPtr, ByVal RcvBufferSize As UInt32) As UInt32
     ''' <summary>
     ''' Defines only the channel's send buffer. Per-subchannel receive buffers are attached
     ''' afterwards with AttachSubChannelBuffer.
     ''' </summary>
-    Public Declare Function F_MSC_SetupExtendedDynamicChannel Lib "MSCDLL.DLL" Alias "MSC_SetupExtendedDynamicChannel" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal NumberOfSubChannels As Byte, ByVal SndBufferSize As UInt32, ByVal pucSndBuffer As UInt32) As UInt32
-    Public Declare Function F_MSC_AttachSubChannelBuffer Lib "MSCDLL.DLL" Alias "MSC_AttachSubChannelBuffer" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal SubChannel As Byte, ByVal BufferSize As UInt32, ByVal pucBuffer As UInt32) As UInt32
+    Public Declare Function F_MSC_SetupExtendedDynamicChannel Lib "MSCDLL.DLL" Alias "MSC_SetupExtendedDynamicChannel" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal NumberOfSubChannels As Byte, ByVal SndBufferSize As UInt32, ByVal pucSndBuffer As IntPtr) As UInt32
+    Public Declare Function F_MSC_AttachSubChannelBuffer Lib "MSCDLL.DLL" Alias "MSC_AttachSubChannelBuffer" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByVal SubChannel As Byte, ByVal BufferSize As UInt32, ByVal pucBuffer As IntPtr) As UInt32
     Public Declare Function F_MSC_DetachSubChannelBuffers Lib "MSCDLL.DLL" Alias "MSC_DetachSubChannelBuffers" (ByVal Handle As UInt32, ByVal OpCode As Byte) As UInt32
     Public Declare Function F_MSC_RefreshChannel Lib "MSCDLL.DLL" Alias "MSC_RefreshChannel" (ByVal Handle As UInt32, ByVal OpCode As Byte) As UInt32
     Public Declare Function F_MSC_GetPosition Lib "MSCDLL.DLL" Alias "MSC_GetPosition" (ByVal Handle As UInt32, ByVal OpCode As Byte, ByRef Position As UInt32) As UInt32

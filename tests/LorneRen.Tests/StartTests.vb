@@ -1,15 +1,14 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class StartTests
 
     <Fact>
-    Public Sub StartShowsReadmeAndReportsMissingDriver()
+    Public Sub StartShowsReadmeAndDriverVersion()
         Using form As New LorneRen.Form1()
             form.Show()
             Application.DoEvents()
             Assert.StartsWith("This is a demo for the Irinos MscDll.", form.tbReadme.Text)
-            Assert.Contains("Failed to load the MscDll. In same directory as the exe?", form.lbHistory.Items.Cast(Of String)())
-            Assert.EndsWith("# ", form.Text)
+            Assert.Contains("MscDll loaded successfully: DLL-Api V1.0, DLL V0.1", History(form))
+            Assert.EndsWith("# DLL-Api V1.0, DLL V0.1", form.Text)
+            form.Close()
         End Using
     End Sub
 End Class

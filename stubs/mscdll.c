@@ -1,0 +1,317 @@
+/*
+ * Stand-in for the measuring system's native driver MSCDLL.DLL.
+ *
+ * The real driver is a Windows DLL for a device that this machine lacks. This plain stand-in
+ * simulates one device with the probes listed in Msc.cfg beside this library, so that the
+ * program's own code can run. It exports only the functions the program calls, with the
+ * parameter types of the Declare lines in src/cl_MscDll.vb.
+ *
+ * Msc.cfg, one line per probe on channel n (1...32):
+ *   T<n> <value>                  a probe that stays at <value>
+ *   T<n> <value> <step> <top>     a probe that climbs from <value> by <step> every millisecond
+ *                                 up to <top> and then starts again from <value>
+ * Other lines are ignored. Without Msc.cfg there is no device.
+ *
+ * Build: gcc -shared -fPIC -pthread -o MSCDLL.DLL mscdll.c
+ */
+#define _GNU_SOURCE
+#include <dlfcn.h>
+#include <pthread.h>
+#include <stdint.h>
+#include <stdio.h>
+#include <stdlib.h>
+#include <string.h>
+#include <time.h>
+
+#define MSC_STATUS_SUCCESS 0u
+#define MSC_STATUS_INVALID_HANDLE 0xF0000002u
+#define MSC_STATUS_INVALID_PARAMS 0xF0000003u
+#define MSC_STATUS_NO_DEVICES 0xF0000005u
+#define MSC_STATUS_NOT_INITIALIZED 0xF0000006u
+#define MSC_STATUS_ALREADY_INITIALIZED 0xF0000007u
+#define MSC_STATUS_FUNCTION_NOT_ALLOWED 0xF0000100u
+#define MSC_STATUS_BUFFER_TO_SHORT 0xF0000401u
+#define MSC_STATUS_ALREADY_RUNNING 0xF0000802u
+#define MSC_STATUS_NOT_IMPLEMENTED 0xF000FFFFu
+
+#define API_VERSION 0x00010000u /* V1.0 */
+#define DLL_VERSION 0x00000001u /* V0.1 */
+#define DEVICE_HANDLE 1u
+#define N_CHANNELS 32
+#define MAX_FIELDS 40
+
+enum { opcRSS = 0x05, opcSAbsT = 0x3A, opcRHS = 0x38, opcRS = 0x40, opcBIO = 0x42 };
+
+struct probe { int present; int32_t value, step, top; };
+
+/* A static channel: its send buffer and the window message posted after each refresh. */
+struct static_channel {
+    int set_up;
+    const uint8_t *snd;
+    uint32_t snd_size, rcv_size;
+    intptr_t hwnd;
+    uint32_t msg, wparam, lparam;
+};
+
+static pthread_mutex_t lock = PTHREAD_MUTEX_INITIALIZER;
+static struct probe probes[N_CHANNELS + 1];
+static int n_devices, opened, initialized, started;
+static int64_t clock_offset_ms; /* device clock minus the machine's clock */
+static struct static_channel statics[3]; /* opcRS, opcBIO, opcRHS */
+
+static struct static_channel *static_channel(int32_t opcode)
+{
+    switch (opcode) {
+    case opcRS: return &statics[0];
+    case opcBIO: return &statics[1];
+    case opcRHS: return &statics[2];
+    }
+    return NULL;
+}
+
+static int64_t now_us(void)
+{
+    struct timespec ts;
+    clock_gettime(CLOCK_MONOTONIC, &ts);
+    return (int64_t)ts.tv_sec * 1000000 + ts.tv_nsec / 1000;
+}
+
+/* The probe's value at the given time in milliseconds. */
+static int32_t probe_value(int ch, int64_t ms)
+{
+    const struct probe *p = &probes[ch];
+    if (!p->present)
+        return 0;
+    if (p->step <= 0 || p->top <= p->value)
+        return p->value;
+    int64_t steps = (int64_t)(p->top - p->value) / p->step + 1;
+    return (int32_t)(p->value + (ms % steps) * p->step);
+}
+
+/* Reads Msc.cfg from this library's folder; returns the number of devices (0 or 1). */
+static int read_config(void)
+{
+    Dl_info info;
+    char path[4096];
+    char line[256];
+    memset(probes, 0, sizeof probes);
+    if (!dladdr((void *)read_config, &info) || !info.dli_fname)
+        return 0;
+    snprintf(path, sizeof path, "%s", info.dli_fname);
+    char *slash = strrchr(path, '/');
+    size_t dir = slash ? (size_t)(slash + 1 - path) : 0;
+    snprintf(path + dir, sizeof path - dir, "Msc.cfg");
+    FILE *f = fopen(path, "r");
+    if (!f)
+        return 0;
+    while (fgets(line, sizeof line, f)) {
+        int ch, value, step, top;
+        int n = sscanf(line, " T%d %d %d %d", &ch, &value, &step, &top);
+        if (n < 2 || ch < 1 || ch > N_CHANNELS)
+            continue;
+        probes[ch].present = 1;
+        probes[ch].value = value;
+        probes[ch].step = n == 4 ? step : 0;
+        probes[ch].top = n == 4 ? top : value;
+    }
+    fclose(f);
+    return 1;
+}
+
+/* Splits "#a;b;c#" into its fields; returns their count, or -1 when it is not framed by '#'. */
+static int split_command(const uint8_t *buf, uint32_t size, char *text, size_t text_size, char **fields)
+{
+    if (size < 2 || size >= text_size || buf[0] != '#' || buf[size - 1] != '#')
+        return -1;
+    memcpy(text, buf + 1, size - 2);
+    text[size - 2] = 0;
+    int n = 0;
+    char *save = NULL;
+    for (char *tok = strtok_r(text, ";", &save); tok && n < MAX_FIELDS; tok = strtok_r(NULL, ";", &save))
+        fields[n++] = tok;
+    return n;
+}
+
+/* Parses a whole decimal number into *out; returns 1 on success. */
+static int parse_int(const char *s, long lo, long hi, long *out)
+{
+    char *end;
+    long v = strtol(s, &end, 10);
+    if (end == s || *end || v < lo || v > hi)
+        return 0;
+    *out = v;
+    return 1;
+}
+
+/* Answers one ASCII command. Returns the answer's error code (0 for success). */
+static int ascii_command(uint8_t opcode, char **f, int n, char *answer, size_t answer_size)
+{
+    long v[8];
+    if (n < 1 || strcmp(f[0], "1") != 0)
+        return 1;
+    switch (opcode) {
+    case opcSAbsT: {
+        static const long lo[8] = { 1, 1970, 1, 1, 0, 0, 0, 0 }, hi[8] = { 1, 9999, 12, 31, 23, 59, 59, 999 };
+        if (n != 8)
+            return 1;
+        for (int i = 0; i < 8; i++)
+            if (!parse_int(f[i], lo[i], hi[i], &v[i]))
+                return 2;
+        struct tm tm = { .tm_year = (int)v[1] - 1900, .tm_mon = (int)v[2] - 1, .tm_mday = (int)v[3],
+                         .tm_hour = (int)v[4], .tm_min = (int)v[5], .tm_sec = (int)v[6] };
+        clock_offset_ms = ((int64_t)timegm(&tm) - time(NULL)) * 1000 + v[7];
+        return 0;
+    }
+    case opcRSS: {
+        if (n != 1)
+            return 1;
+        size_t len = (size_t)snprintf(answer, answer_size, "#0;SIM");
+        for (int ch = 1; ch <= N_CHANNELS && len < answer_size; ch++)
+            if (probes[ch].present)
+                len += (size_t)snprintf(answer + len, answer_size - len, ";T%d", ch);
+        if (len < answer_size)
+            snprintf(answer + len, answer_size - len, "#");
+        return 0;
+    }
+    }
+    return -1;
+}
+
+void MSC_GetVersion(uint32_t *ApiVersion, uint32_t *DllVersion)
+{
+    *ApiVersion = API_VERSION;
+    *DllVersion = DLL_VERSION;
+}
+
+uint32_t MSC_EnumerateDevices(uint32_t *DeviceNumber)
+{
+    pthread_mutex_lock(&lock);
+    if (!opened)
+        n_devices = read_config();
+    *DeviceNumber = (uint32_t)n_devices;
+    pthread_mutex_unlock(&lock);
+    return n_devices ? MSC_STATUS_SUCCESS : MSC_STATUS_NO_DEVICES;
+}
+
+uint32_t MSC_GetDeviceInfo(uint32_t Index, uint32_t *BusType, uint8_t *UniqueID)
+{
+    if (Index >= (uint32_t)n_devices)
+        return MSC_STATUS_NO_DEVICES;
+    *BusType = 1;
+    snprintf((char *)UniqueID, 40, "SIM-MSC-%04u", Index + 1);
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_OpenDevice(uint32_t Index, uint32_t *Handle)
+{
+    if (Index >= (uint32_t)n_devices)
+        return MSC_STATUS_NO_DEVICES;
+    if (opened)
+        return MSC_STATUS_FUNCTION_NOT_ALLOWED;
+    opened = 1;
+    *Handle = DEVICE_HANDLE;
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_InitDevice(uint32_t Handle)
+{
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (initialized)
+        return MSC_STATUS_ALREADY_INITIALIZED;
+    initialized = 1;
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_Start(uint32_t Handle, uint32_t SndPeriod, uint32_t DisconnectTimeout, uint32_t RetryCount, uint32_t RespondsTimeout)
+{
+    (void)SndPeriod; (void)DisconnectTimeout; (void)RetryCount; (void)RespondsTimeout;
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (!initialized)
+        return MSC_STATUS_NOT_INITIALIZED;
+    if (started)
+        return MSC_STATUS_ALREADY_RUNNING;
+    started = 1;
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_Stop(uint32_t Handle)
+{
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    started = 0;
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_CloseDevice(uint32_t Handle)
+{
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    MSC_Stop(Handle);
+    opened = initialized = 0;
+    memset(statics, 0, sizeof statics);
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_WriteCommand(uint32_t Handle, uint8_t OpCode, uint32_t SndBufferSize, const uint8_t *pucBuffer,
+                          uint32_t RcvBufferSize, uint8_t *pucRcvBuffer, uint32_t *BytesReceived, uint32_t Timeout)
+{
+    char text[1024], answer[1024] = "", *fields[MAX_FIELDS];
+    (void)Timeout;
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (!started)
+        return MSC_STATUS_NOT_INITIALIZED;
+    if (!pucBuffer || !pucRcvBuffer)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    int n = split_command(pucBuffer, SndBufferSize, text, sizeof text, fields);
+    int code = n < 0 ? 1 : ascii_command(OpCode, fields, n, answer, sizeof answer);
+    pthread_mutex_unlock(&lock);
+    if (code < 0)
+        return MSC_STATUS_NOT_IMPLEMENTED;
+    if (code > 0 || !answer[0])
+        snprintf(answer, sizeof answer, "#%d#", code);
+    uint32_t len = (uint32_t)strlen(answer);
+    if (len > RcvBufferSize)
+        return MSC_STATUS_BUFFER_TO_SHORT;
+    memcpy(pucRcvBuffer, answer, len);
+    *BytesReceived = len;
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_SetupStaticChannel(uint32_t Handle, uint8_t OpCode, uint32_t SndBufferSize, const uint8_t *pucSndBuffer, uint32_t RcvBufferSize)
+{
+    struct static_channel *c = static_channel(OpCode);
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (!c || !pucSndBuffer || !SndBufferSize)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    c->set_up = 1;
+    c->snd = pucSndBuffer;
+    c->snd_size = SndBufferSize;
+    c->rcv_size = RcvBufferSize;
+    pthread_mutex_unlock(&lock);
+    return MSC_STATUS_SUCCESS;
+}
+
+/* Opcode -1 registers the message for communication time-outs, which this device never has. */
+uint32_t MSC_SetNotificationMessage(uint32_t Handle, int32_t OpCode, intptr_t hWnd, uint32_t MsgCode, uint32_t wParam, uint32_t lParam)
+{
+    struct static_channel *c = static_channel(OpCode);
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (OpCode == -1)
+        return MSC_STATUS_SUCCESS;
+    if (!c || !c->set_up)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    c->hwnd = hWnd;
+    c->msg = MsgCode;
+    c->wparam = wParam;
+    c->lparam = lParam;
+    pthread_mutex_unlock(&lock);
+    return MSC_STATUS_SUCCESS;
+}
