@@ -635,6 +635,64 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub tmrUpdateStatic_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrUpdateStatic.Tick
+        ' Start of the second whose updates are being counted.
+        Static dtCountStart As DateTime = DateTime.Now
+        Dim aslValues(N_STATIC_CHANNELS - 1) As Integer
+        Dim aucHardStat(N_STATIC_CHANNELS - 1) As Byte
+        Dim aucInputs(INOUT_BITS \ 8 - 1) As Byte
+        Dim aucOutputs(INOUT_BITS \ 8 - 1) As Byte
+        Dim str As String
+
+        'show static measurement values
+        If bNewStaticMeasurementValuesAvailable Then
+            bNewStaticMeasurementValuesAvailable = False
+            cIrinos.GetStaticMeasurementValues(aslValues)
+            For i As Integer = 0 To N_STATIC_CHANNELS - 1
+                albStaticValues(i).Text = aslValues(i).ToString
+            Next
+        End If
+
+        'show hardware status, one byte per channel
+        If bNewHardStatAvailable Then
+            bNewHardStatAvailable = False
+            cIrinos.GetHardStat(aucHardStat)
+            For i As Integer = 0 To N_STATIC_CHANNELS - 1
+                albHardStat(i).Text = aucHardStat(i).ToString
+            Next
+        End If
+
+        'show inputs and send outputs
+        If bNewBitIOValuesAvailable Then
+            bNewBitIOValuesAvailable = False
+            cIrinos.GetBitIO(aucInputs)
+            ' Bit n lies in byte n \ 8 at bit n Mod 8. The grid shows 16 inputs per column, so
+            ' input n + 1 is in column n \ 16, row n Mod 16.
+            For n As Integer = 0 To INOUT_BITS - 1
+                dataGridViewInputs.Rows(n Mod 16).Cells(n \ 16).Value = ((aucInputs(n \ 8) >> (n Mod 8)) And 1) = 1
+                If acbOutputs(n).Checked Then aucOutputs(n \ 8) = aucOutputs(n \ 8) Or CByte(1 << (n Mod 8))
+            Next
+            cIrinos.RefreshOutputs(aucOutputs)
+        End If
+
+        'once a second: show and clear the update counters
+        If DateTime.Now >= dtCountStart.AddSeconds(1) Then
+            dtCountStart = DateTime.Now
+            lbStaticUpdates.Text = String.Format("{0} Updates", ulNStaticMeasurementValueUpdates)
+            lbHardStatUpdates.Text = String.Format("{0} Updates", ulNHardStatUpdates)
+            lbBitIOUpdates.Text = String.Format("{0} Updates", ulNBitIOValueUpdates)
+            ulNStaticMeasurementValueUpdates = 0
+            ulNHardStatUpdates = 0
+            ulNBitIOValueUpdates = 0
+        End If
+
+        'show connection status
+        str = "Connection status: " & cIrinos.eConnStat.ToString
+        If bTimedOut Then str &= " - communication timed out"
+        toolStripStatusLabelConnection.Text = str
+
+    End Sub
+
     Private Sub tmrUpdateDynMeas_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrUpdateDynMeas.Tick
         Dim ulBytesPerChReceived As UInt32 = 0
         Dim ulValuesPerChReceived As UInt32 = 0

@@ -22,6 +22,7 @@
 #include <stdlib.h>
 #include <string.h>
 #include <time.h>
+#include <unistd.h>
 
 #define MSC_STATUS_SUCCESS 0u
 #define MSC_STATUS_INVALID_HANDLE 0xF0000002u
@@ -30,8 +31,11 @@
 #define MSC_STATUS_NOT_INITIALIZED 0xF0000006u
 #define MSC_STATUS_ALREADY_INITIALIZED 0xF0000007u
 #define MSC_STATUS_FUNCTION_NOT_ALLOWED 0xF0000100u
+#define MSC_STATUS_NO_DATA_AVAILABLE 0xF0000200u
 #define MSC_STATUS_BUFFER_TO_SHORT 0xF0000401u
+#define MSC_STATUS_NOT_CONFIGERED 0xF0000801u
 #define MSC_STATUS_ALREADY_RUNNING 0xF0000802u
+#define MSC_STATUS_THREAD_NOT_STARTED 0xF0000803u
 #define MSC_STATUS_NOT_IMPLEMENTED 0xF000FFFFu
 
 #define API_VERSION 0x00010000u /* V1.0 */
@@ -39,6 +43,8 @@
 #define DEVICE_HANDLE 1u
 #define N_CHANNELS 32
 #define MAX_FIELDS 40
+#define STATIC_PERIOD_US 10000 /* static channels are refreshed every 10 ms */
+#define N_BITIO_BYTES 16
 
 enum { opcRSS = 0x05, opcSAbsT = 0x3A, opcRHS = 0x38, opcRS = 0x40, opcBIO = 0x42 };
 
@@ -51,11 +57,27 @@ struct static_channel {
     uint32_t snd_size, rcv_size;
     intptr_t hwnd;
     uint32_t msg, wparam, lparam;
+    uint8_t answer[4 * N_CHANNELS];
+    uint32_t answer_size;
 };
+
+/* Mono's embedding API, exported by the mono executable that runs the program (weak: absent
+ * elsewhere, and then no message is posted). The device's thread joins the program's own
+ * application domain, whose window system gets the messages. */
+extern void *mono_domain_get(void) __attribute__((weak));
+extern void *mono_thread_attach(void *domain) __attribute__((weak));
+extern void mono_thread_detach(void *thread) __attribute__((weak));
+extern void *mono_image_loaded(const char *name) __attribute__((weak));
+extern void *mono_class_from_name(void *image, const char *name_space, const char *name) __attribute__((weak));
+extern void *mono_class_get_method_from_name(void *klass, const char *name, int param_count) __attribute__((weak));
+extern void *mono_runtime_invoke(void *method, void *obj, void **params, void **exc) __attribute__((weak));
 
 static pthread_mutex_t lock = PTHREAD_MUTEX_INITIALIZER;
 static struct probe probes[N_CHANNELS + 1];
 static int n_devices, opened, initialized, started;
+static int64_t start_us; /* the probes' time 0 */
+static pthread_t thread;
+static void *program_domain; /* the application domain that started the device */
 static int64_t clock_offset_ms; /* device clock minus the machine's clock */
 static struct static_channel statics[3]; /* opcRS, opcBIO, opcRHS */
 
@@ -86,6 +108,79 @@ static int32_t probe_value(int ch, int64_t ms)
         return p->value;
     int64_t steps = (int64_t)(p->top - p->value) / p->step + 1;
     return (int32_t)(p->value + (ms % steps) * p->step);
+}
+
+/* Computes a static channel's answer: the probes' values, their hardware status, or the inputs,
+ * which are wired back to the outputs of the same number. */
+static void refresh_static(struct static_channel *c, int64_t ms)
+{
+    memset(c->answer, 0, sizeof c->answer);
+    if (c == &statics[0]) {
+        for (int ch = 1; ch <= N_CHANNELS; ch++) {
+            uint32_t v = (uint32_t)probe_value(ch, ms);
+            for (int b = 0; b < 4; b++)
+                c->answer[4 * (ch - 1) + b] = (uint8_t)(v >> (8 * b));
+        }
+        c->answer_size = 4 * N_CHANNELS;
+    } else if (c == &statics[1]) {
+        memcpy(c->answer, c->snd, c->snd_size < N_BITIO_BYTES ? c->snd_size : N_BITIO_BYTES);
+        c->answer_size = N_BITIO_BYTES;
+    } else {
+        for (int ch = 1; ch <= N_CHANNELS; ch++)
+            c->answer[ch - 1] = (uint8_t)probes[ch].present;
+        c->answer_size = N_CHANNELS;
+    }
+    if (c->answer_size > c->rcv_size)
+        c->answer_size = c->rcv_size;
+}
+
+/* Posts a window message to the program's window through Mono's own message queue. */
+static void post_message(intptr_t hwnd, int32_t msg, intptr_t wparam, intptr_t lparam)
+{
+    static void *method;
+    void *args[4] = { &hwnd, &msg, &wparam, &lparam }, *exc = NULL;
+    if (!method && mono_image_loaded) {
+        void *image = mono_image_loaded("System.Windows.Forms");
+        void *klass = image ? mono_class_from_name(image, "System.Windows.Forms", "XplatUI") : NULL;
+        method = klass ? mono_class_get_method_from_name(klass, "PostMessage", 4) : NULL;
+    }
+    if (method)
+        mono_runtime_invoke(method, NULL, args, &exc);
+}
+
+/* The device's own work from MSC_Start to MSC_Stop. */
+static void *device_thread(void *arg)
+{
+    struct static_channel posts[3];
+    void *mono_thread = program_domain ? mono_thread_attach(program_domain) : NULL;
+    int64_t next_static = now_us();
+    (void)arg;
+    for (;;) {
+        int n_posts = 0;
+        pthread_mutex_lock(&lock);
+        if (!started) {
+            pthread_mutex_unlock(&lock);
+            break;
+        }
+        int64_t now = now_us();
+        if (now >= next_static) {
+            for (int i = 0; i < 3; i++) {
+                if (!statics[i].set_up)
+                    continue;
+                refresh_static(&statics[i], (now - start_us) / 1000);
+                if (statics[i].hwnd)
+                    posts[n_posts++] = statics[i];
+            }
+            next_static = now + STATIC_PERIOD_US;
+        }
+        pthread_mutex_unlock(&lock);
+        for (int i = 0; i < n_posts; i++)
+            post_message(posts[i].hwnd, (int32_t)posts[i].msg, posts[i].wparam, posts[i].lparam);
+        usleep(1000);
+    }
+    if (mono_thread)
+        mono_thread_detach(mono_thread);
+    return NULL;
 }
 
 /* Reads Msc.cfg from this library's folder; returns the number of devices (0 or 1). */
@@ -233,6 +328,12 @@ uint32_t MSC_Start(uint32_t Handle, uint32_t SndPeriod, uint32_t DisconnectTimeo
     if (started)
         return MSC_STATUS_ALREADY_RUNNING;
     started = 1;
+    start_us = now_us();
+    program_domain = mono_domain_get ? mono_domain_get() : NULL;
+    if (pthread_create(&thread, NULL, device_thread, NULL) != 0) {
+        started = 0;
+        return MSC_STATUS_THREAD_NOT_STARTED;
+    }
     return MSC_STATUS_SUCCESS;
 }
 
@@ -240,7 +341,12 @@ uint32_t MSC_Stop(uint32_t Handle)
 {
     if (Handle != DEVICE_HANDLE || !opened)
         return MSC_STATUS_INVALID_HANDLE;
+    pthread_mutex_lock(&lock);
+    int was_started = started;
     started = 0;
+    pthread_mutex_unlock(&lock);
+    if (was_started)
+        pthread_join(thread, NULL);
     return MSC_STATUS_SUCCESS;
 }
 
@@ -293,6 +399,7 @@ uint32_t MSC_SetupStaticChannel(uint32_t Handle, uint8_t OpCode, uint32_t SndBuf
     c->snd = pucSndBuffer;
     c->snd_size = SndBufferSize;
     c->rcv_size = RcvBufferSize;
+    c->answer_size = 0;
     pthread_mutex_unlock(&lock);
     return MSC_STATUS_SUCCESS;
 }
@@ -314,4 +421,41 @@ uint32_t MSC_SetNotificationMessage(uint32_t Handle, int32_t OpCode, intptr_t hW
     c->lparam = lParam;
     pthread_mutex_unlock(&lock);
     return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_ReadStatic(uint32_t Handle, uint8_t OpCode, uint32_t BufferSize, uint8_t *Buffer, uint32_t *DataCount)
+{
+    struct static_channel *c = static_channel(OpCode);
+    uint32_t status = MSC_STATUS_SUCCESS;
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (!c || !Buffer)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    if (!c->set_up)
+        status = MSC_STATUS_NOT_CONFIGERED;
+    else if (!c->answer_size)
+        status = MSC_STATUS_NO_DATA_AVAILABLE;
+    else {
+        *DataCount = c->answer_size < BufferSize ? c->answer_size : BufferSize;
+        memcpy(Buffer, c->answer, *DataCount);
+    }
+    pthread_mutex_unlock(&lock);
+    return status;
+}
+
+/* Refreshes the channel at once, for instance after its send buffer got new outputs. */
+uint32_t MSC_RefreshChannel(uint32_t Handle, uint8_t OpCode)
+{
+    struct static_channel *c = static_channel(OpCode);
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (!c)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    uint32_t status = c->set_up ? MSC_STATUS_SUCCESS : MSC_STATUS_NOT_CONFIGERED;
+    if (c->set_up)
+        refresh_static(c, (now_us() - start_us) / 1000);
+    pthread_mutex_unlock(&lock);
+    return status;
 }
