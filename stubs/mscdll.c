@@ -16,6 +16,8 @@
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>
+#include <float.h>
+#include <locale.h>
 #include <pthread.h>
 #include <stdint.h>
 #include <stdio.h>
@@ -30,6 +32,7 @@
 #define MSC_STATUS_NO_DEVICES 0xF0000005u
 #define MSC_STATUS_NOT_INITIALIZED 0xF0000006u
 #define MSC_STATUS_ALREADY_INITIALIZED 0xF0000007u
+#define MSC_STATUS_INVALID_CHANNEL_TYPE 0xF0000009u
 #define MSC_STATUS_FUNCTION_NOT_ALLOWED 0xF0000100u
 #define MSC_STATUS_NO_DATA_AVAILABLE 0xF0000200u
 #define MSC_STATUS_BUFFER_TO_SHORT 0xF0000401u
@@ -46,7 +49,8 @@
 #define STATIC_PERIOD_US 10000 /* static channels are refreshed every 10 ms */
 #define N_BITIO_BYTES 16
 
-enum { opcRSS = 0x05, opcSAbsT = 0x3A, opcRHS = 0x38, opcRS = 0x40, opcBIO = 0x42 };
+enum { opcRSS = 0x05, opcSAbsT = 0x3A, opcRHS = 0x38, opcRS = 0x40, opcBIO = 0x42,
+       opcWCL = 0x22, opcDT = 0x30, opcAT = 0x31, opcIT = 0x32, opcRSW = 0x44, opcDDM1 = 0x50, opcRDM1 = 0x60 };
 
 struct probe { int present; int32_t value, step, top; };
 
@@ -81,6 +85,22 @@ static void *program_domain; /* the application domain that started the device *
 static int64_t clock_offset_ms; /* device clock minus the machine's clock */
 static struct static_channel statics[3]; /* opcRS, opcBIO, opcRHS */
 
+/* Channel list 1, trigger 1, dynamic measurement 1 and the sub-channel buffers of opcRDM1. */
+static struct {
+    int list[N_CHANNELS], list_size;
+    int trigger_defined, position, trigger_channel;
+    double interval_us, divisor, distance, start, stop;
+    int active, was_active, event;
+    int64_t next_event_us, last_ms; /* time trigger: next event; position trigger: last ms seen */
+    double last_position;
+    int targets_met;                /* position trigger: events so far */
+    int measurement_defined, measurement_was_active;
+    uint32_t max_values, stored;
+    int n_sub;
+    uint8_t *buf[N_CHANNELS];
+    uint32_t buf_size[N_CHANNELS];
+} dyn;
+
 static struct static_channel *static_channel(int32_t opcode)
 {
     switch (opcode) {
@@ -106,8 +126,14 @@ static int32_t probe_value(int ch, int64_t ms)
         return 0;
     if (p->step <= 0 || p->top <= p->value)
         return p->value;
-    int64_t steps = (int64_t)(p->top - p->value) / p->step + 1;
+    int64_t steps = ((int64_t)p->top - p->value) / p->step + 1;
     return (int32_t)(p->value + (ms % steps) * p->step);
+}
+
+static void put_le32(uint8_t *p, uint32_t v)
+{
+    for (int b = 0; b < 4; b++)
+        p[b] = (uint8_t)(v >> (8 * b));
 }
 
 /* Computes a static channel's answer: the probes' values, their hardware status, or the inputs,
@@ -116,11 +142,8 @@ static void refresh_static(struct static_channel *c, int64_t ms)
 {
     memset(c->answer, 0, sizeof c->answer);
     if (c == &statics[0]) {
-        for (int ch = 1; ch <= N_CHANNELS; ch++) {
-            uint32_t v = (uint32_t)probe_value(ch, ms);
-            for (int b = 0; b < 4; b++)
-                c->answer[4 * (ch - 1) + b] = (uint8_t)(v >> (8 * b));
-        }
+        for (int ch = 1; ch <= N_CHANNELS; ch++)
+            put_le32(c->answer + 4 * (ch - 1), (uint32_t)probe_value(ch, ms));
         c->answer_size = 4 * N_CHANNELS;
     } else if (c == &statics[1]) {
         memcpy(c->answer, c->snd, c->snd_size < N_BITIO_BYTES ? c->snd_size : N_BITIO_BYTES);
@@ -132,6 +155,72 @@ static void refresh_static(struct static_channel *c, int64_t ms)
     }
     if (c->answer_size > c->rcv_size)
         c->answer_size = c->rcv_size;
+}
+
+/* Measurement 1 is full when it holds its values or a sub-channel buffer has no room left. */
+static int measurement_full(void)
+{
+    if (dyn.stored >= dyn.max_values)
+        return 1;
+    for (int k = 0; k < dyn.n_sub; k++)
+        if (dyn.buf[k] && (dyn.stored + 1) * 4 > dyn.buf_size[k])
+            return 1;
+    return 0;
+}
+
+static int measurement_active(void)
+{
+    return dyn.measurement_defined && dyn.active && !measurement_full();
+}
+
+/* A trigger event: each listed channel's value at that time goes into its sub-channel buffer. */
+static void trigger_event(int64_t ms)
+{
+    dyn.event = 1;
+    if (!measurement_active() || !dyn.n_sub)
+        return;
+    for (int k = 0; k < dyn.n_sub && k < dyn.list_size; k++)
+        if (dyn.buf[k])
+            put_le32(dyn.buf[k] + 4 * dyn.stored, (uint32_t)probe_value(dyn.list[k], ms));
+    dyn.stored++;
+}
+
+/* Fires the events of trigger 1 up to the given time. */
+static void run_trigger(int64_t now)
+{
+    if (!dyn.active)
+        return;
+    if (!dyn.position) {
+        for (; dyn.next_event_us <= now; dyn.next_event_us += (int64_t)dyn.interval_us)
+            trigger_event((dyn.next_event_us - start_us) / 1000);
+        return;
+    }
+    /* The position is the channel's value divided by the divisor. An event fires where the
+     * climbing position reaches start, then each further distance; the one at stop is the last.
+     * Where a sawtooth falls back, it climbs anew from below. */
+    for (int64_t ms = dyn.last_ms + 1; ms <= (now - start_us) / 1000 && dyn.active; ms++) {
+        double position = probe_value(dyn.trigger_channel, ms) / dyn.divisor;
+        double target = dyn.start + dyn.targets_met * dyn.distance;
+        double below = position < dyn.last_position ? -DBL_MAX : dyn.last_position;
+        while (dyn.active && below < target && position >= target) {
+            trigger_event(ms);
+            target = dyn.start + ++dyn.targets_met * dyn.distance;
+            if (target > dyn.stop + dyn.distance * 1e-9)
+                dyn.active = 0;
+        }
+        dyn.last_position = position;
+        dyn.last_ms = ms;
+    }
+}
+
+/* Bits of opcRSW: 0 trigger 1 active, 1 it was active, 2 it had an event, 4 measurement 1
+ * active, 5 it was active, 6 a value is stored, 7 values are being read, 8 buffer full. */
+static uint32_t software_status(void)
+{
+    int reading = measurement_active() && dyn.n_sub > 0;
+    return (uint32_t)dyn.active | dyn.was_active << 1 | dyn.event << 2 | measurement_active() << 4
+         | dyn.measurement_was_active << 5 | (dyn.stored > 0) << 6 | reading << 7
+         | (dyn.measurement_defined && measurement_full()) << 8;
 }
 
 /* Posts a window message to the program's window through Mono's own message queue. */
@@ -173,6 +262,7 @@ static void *device_thread(void *arg)
             }
             next_static = now + STATIC_PERIOD_US;
         }
+        run_trigger(now);
         pthread_mutex_unlock(&lock);
         for (int i = 0; i < n_posts; i++)
             post_message(posts[i].hwnd, (int32_t)posts[i].msg, posts[i].wparam, posts[i].lparam);
@@ -238,6 +328,30 @@ static int parse_int(const char *s, long lo, long hi, long *out)
     return 1;
 }
 
+/* Parses a decimal number, with '.' or ',' as its decimal point, into *out; returns 1 on success. */
+static int parse_double(char *s, double *out)
+{
+    static locale_t c_locale;
+    char *end;
+    if (!c_locale)
+        c_locale = newlocale(LC_ALL_MASK, "C", (locale_t)0);
+    for (char *p = s; *p; p++)
+        if (*p == ',')
+            *p = '.';
+    *out = strtod_l(s, &end, c_locale);
+    return end != s && !*end;
+}
+
+/* Parses a channel name T1...T32 into *ch; returns 1 on success. */
+static int parse_channel(const char *s, int *ch)
+{
+    long v;
+    if (s[0] != 'T' || !parse_int(s + 1, 1, N_CHANNELS, &v))
+        return 0;
+    *ch = (int)v;
+    return 1;
+}
+
 /* Answers one ASCII command. Returns the answer's error code (0 for success). */
 static int ascii_command(uint8_t opcode, char **f, int n, char *answer, size_t answer_size)
 {
@@ -268,6 +382,66 @@ static int ascii_command(uint8_t opcode, char **f, int n, char *answer, size_t a
             snprintf(answer + len, answer_size - len, "#");
         return 0;
     }
+    case opcWCL:
+        if (n < 2 || n > N_CHANNELS + 1)
+            return 1;
+        for (int i = 1; i < n; i++)
+            if (!parse_channel(f[i], &dyn.list[i - 1]))
+                return 2;
+        dyn.list_size = n - 1;
+        return 0;
+    case opcDT: {
+        /* time: #1;T;*;1;<interval ms>;*;*#, position: #1;P;T<n>;<divisor>;<distance>;<start>;<stop># */
+        double d[4] = { 0 };
+        int ch = 0, position = n == 7 && strcmp(f[1], "P") == 0;
+        if (n != 7 || (!position && strcmp(f[1], "T") != 0))
+            return 1;
+        for (int i = 0; i < 4; i++)
+            if ((position || i == 1) && !parse_double(f[3 + i], &d[i]))
+                return 2;
+        if ((position && (!parse_channel(f[2], &ch) || d[0] == 0)) || d[1] * 1000 < 1)
+            return 2;
+        dyn.trigger_defined = 1;
+        dyn.position = position;
+        dyn.trigger_channel = ch;
+        dyn.divisor = d[0];
+        dyn.distance = d[1];
+        dyn.start = d[2];
+        dyn.stop = d[3];
+        dyn.interval_us = d[1] * 1000;
+        dyn.active = dyn.was_active = dyn.event = 0;
+        return 0;
+    }
+    case opcAT:
+    case opcIT:
+        if (n != 1)
+            return 1;
+        if (opcode == opcIT) {
+            dyn.active = 0;
+            return 0;
+        }
+        if (!dyn.trigger_defined)
+            return 3;
+        int64_t now = now_us();
+        dyn.active = dyn.was_active = 1;
+        dyn.event = dyn.targets_met = 0;
+        dyn.next_event_us = now + (int64_t)dyn.interval_us;
+        dyn.last_ms = (now - start_us) / 1000;
+        if (dyn.position)
+            dyn.last_position = probe_value(dyn.trigger_channel, dyn.last_ms) / dyn.divisor;
+        if (dyn.measurement_defined)
+            dyn.measurement_was_active = 1;
+        return 0;
+    case opcDDM1:
+        if (n != 4)
+            return 1;
+        if (strcmp(f[1], "1") != 0 || strcmp(f[2], "1") != 0 || !parse_int(f[3], 1, INT32_MAX, &v[0]))
+            return 2;
+        dyn.measurement_defined = 1;
+        dyn.measurement_was_active = 0;
+        dyn.max_values = (uint32_t)v[0];
+        dyn.stored = 0;
+        return 0;
     }
     return -1;
 }
@@ -357,6 +531,7 @@ uint32_t MSC_CloseDevice(uint32_t Handle)
     MSC_Stop(Handle);
     opened = initialized = 0;
     memset(statics, 0, sizeof statics);
+    memset(&dyn, 0, sizeof dyn);
     return MSC_STATUS_SUCCESS;
 }
 
@@ -372,14 +547,21 @@ uint32_t MSC_WriteCommand(uint32_t Handle, uint8_t OpCode, uint32_t SndBufferSiz
     if (!pucBuffer || !pucRcvBuffer)
         return MSC_STATUS_INVALID_PARAMS;
     pthread_mutex_lock(&lock);
-    int n = split_command(pucBuffer, SndBufferSize, text, sizeof text, fields);
-    int code = n < 0 ? 1 : ascii_command(OpCode, fields, n, answer, sizeof answer);
+    int code = 0;
+    uint32_t len = 4;
+    if (OpCode == opcRSW) { /* binary: one byte sent, four answered */
+        run_trigger(now_us());
+        put_le32((uint8_t *)answer, software_status());
+    } else {
+        int n = split_command(pucBuffer, SndBufferSize, text, sizeof text, fields);
+        code = n < 0 ? 1 : ascii_command(OpCode, fields, n, answer, sizeof answer);
+        if (code > 0 || !answer[0])
+            snprintf(answer, sizeof answer, "#%d#", code);
+        len = (uint32_t)strlen(answer);
+    }
     pthread_mutex_unlock(&lock);
     if (code < 0)
         return MSC_STATUS_NOT_IMPLEMENTED;
-    if (code > 0 || !answer[0])
-        snprintf(answer, sizeof answer, "#%d#", code);
-    uint32_t len = (uint32_t)strlen(answer);
     if (len > RcvBufferSize)
         return MSC_STATUS_BUFFER_TO_SHORT;
     memcpy(pucRcvBuffer, answer, len);
@@ -458,4 +640,50 @@ uint32_t MSC_RefreshChannel(uint32_t Handle, uint8_t OpCode)
         refresh_static(c, (now_us() - start_us) / 1000);
     pthread_mutex_unlock(&lock);
     return status;
+}
+
+uint32_t MSC_SetupExtendedDynamicChannel(uint32_t Handle, uint8_t OpCode, uint8_t NumberOfSubChannels, uint32_t SndBufferSize, const uint8_t *pucSndBuffer)
+{
+    (void)SndBufferSize; (void)pucSndBuffer;
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (OpCode != opcRDM1)
+        return MSC_STATUS_INVALID_CHANNEL_TYPE;
+    if (NumberOfSubChannels < 1 || NumberOfSubChannels > N_CHANNELS)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    dyn.n_sub = NumberOfSubChannels;
+    memset(dyn.buf, 0, sizeof dyn.buf);
+    memset(dyn.buf_size, 0, sizeof dyn.buf_size);
+    dyn.stored = 0;
+    pthread_mutex_unlock(&lock);
+    return MSC_STATUS_SUCCESS;
+}
+
+uint32_t MSC_AttachSubChannelBuffer(uint32_t Handle, uint8_t OpCode, uint8_t SubChannel, uint32_t BufferSize, uint8_t *pucBuffer)
+{
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (OpCode != opcRDM1 || !dyn.n_sub)
+        return MSC_STATUS_NOT_CONFIGERED;
+    if (SubChannel >= dyn.n_sub || !pucBuffer)
+        return MSC_STATUS_INVALID_PARAMS;
+    pthread_mutex_lock(&lock);
+    dyn.buf[SubChannel] = pucBuffer;
+    dyn.buf_size[SubChannel] = BufferSize;
+    pthread_mutex_unlock(&lock);
+    return MSC_STATUS_SUCCESS;
+}
+
+/* The bytes written so far into each sub-channel buffer. */
+uint32_t MSC_GetPosition(uint32_t Handle, uint8_t OpCode, uint32_t *Position)
+{
+    if (Handle != DEVICE_HANDLE || !opened)
+        return MSC_STATUS_INVALID_HANDLE;
+    if (OpCode != opcRDM1 || !dyn.n_sub)
+        return MSC_STATUS_NOT_CONFIGERED;
+    pthread_mutex_lock(&lock);
+    *Position = dyn.stored * 4;
+    pthread_mutex_unlock(&lock);
+    return MSC_STATUS_SUCCESS;
 }
