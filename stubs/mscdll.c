@@ -217,9 +217,9 @@ static void run_trigger(int64_t now)
  * active, 5 it was active, 6 a value is stored, 7 values are being read, 8 buffer full. */
 static uint32_t software_status(void)
 {
-    int reading = measurement_active() && dyn.n_sub > 0;
-    return (uint32_t)dyn.active | dyn.was_active << 1 | dyn.event << 2 | measurement_active() << 4
-         | dyn.measurement_was_active << 5 | (dyn.stored > 0) << 6 | reading << 7
+    int active = measurement_active();
+    return (uint32_t)dyn.active | dyn.was_active << 1 | dyn.event << 2 | active << 4
+         | dyn.measurement_was_active << 5 | (dyn.stored > 0) << 6 | (active && dyn.n_sub > 0) << 7
          | (dyn.measurement_defined && measurement_full()) << 8;
 }
 
@@ -550,7 +550,6 @@ uint32_t MSC_WriteCommand(uint32_t Handle, uint8_t OpCode, uint32_t SndBufferSiz
     int code = 0;
     uint32_t len = 4;
     if (OpCode == opcRSW) { /* binary: one byte sent, four answered */
-        run_trigger(now_us());
         put_le32((uint8_t *)answer, software_status());
     } else {
         int n = split_command(pucBuffer, SndBufferSize, text, sizeof text, fields);
