@@ -130,9 +130,9 @@ Public Class cl_Irinos
         Next
 
         ' Driver calls return 0 on success. Each later stage runs only while the previous one
-        ' succeeded.
+        ' succeeded. An enumeration that succeeds with no device also means no devices.
         ulResult = F_MSC_EnumerateDevices(ulDeviceNumber)
-        If ulResult <> 0 Then eStatus = E_CONNECT_STATUS.cscNoDevices
+        If ulResult <> 0 Or ulDeviceNumber = 0 Then eStatus = E_CONNECT_STATUS.cscNoDevices
 
         If eStatus = E_CONNECT_STATUS.cscTryConnect Then
             ulBusType = 0

@@ -452,6 +452,7 @@ void MSC_GetVersion(uint32_t *ApiVersion, uint32_t *DllVersion)
     *DllVersion = DLL_VERSION;
 }
 
+/* Enumeration itself succeeds; it counts one device with Msc.cfg and none without it. */
 uint32_t MSC_EnumerateDevices(uint32_t *DeviceNumber)
 {
     pthread_mutex_lock(&lock);
@@ -459,7 +460,7 @@ uint32_t MSC_EnumerateDevices(uint32_t *DeviceNumber)
         n_devices = read_config();
     *DeviceNumber = (uint32_t)n_devices;
     pthread_mutex_unlock(&lock);
-    return n_devices ? MSC_STATUS_SUCCESS : MSC_STATUS_NO_DEVICES;
+    return MSC_STATUS_SUCCESS;
 }
 
 uint32_t MSC_GetDeviceInfo(uint32_t Index, uint32_t *BusType, uint8_t *UniqueID)
