@@ -328,7 +328,7 @@ Public Class cl_Irinos
         If F_MSC_WriteCommand(pDevice, eOpcode, ulSendSize, pucSndBufferCmd, MSC_BUF_SIZE_WRITECMD, pucRcvBufferCmd, ulReceiveSize, 500) = 0 Then
             bResult = True
             Marshal.Copy(pucRcvBufferCmd, aucReceiveData, 0, CInt(ulReceiveSize))
-            str = System.Text.Encoding.ASCII.GetString(aucReceiveData)
+            str = System.Text.Encoding.ASCII.GetString(aucReceiveData, 0, CInt(ulReceiveSize))
         End If
         Return bResult
     End Function

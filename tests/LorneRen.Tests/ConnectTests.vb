@@ -8,6 +8,7 @@ Public Class ConnectTests
         Assert.Contains("Connection established successfully.", History(form))
         Assert.True(form.tbSystemString.Visible)
         Assert.Contains(";T1;T4#", form.tbSystemString.Text)
+        Assert.Contains("System string: #0;SIM;T1;T4#", History(form))
 
         form.btnConnect.PerformClick()
         Assert.Equal("Connection closed", History(form).Last())
