@@ -19,7 +19,7 @@ Partial Public Class Form1
         Dim ulUsedChs As UInteger
         Dim ulNoReadouts As UInteger
         Dim nData As Integer
-        Dim ioWriteFile As StreamWriter
+        Dim ioWriteFile As StreamWriter = Nothing
 
         sFilePath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
@@ -103,6 +103,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            If ioWriteFile IsNot Nothing Then ioWriteFile.Close()
             sDynValuesCSV = "Dynamic measurement: cannot write DynValues.csv (" & ex.Message & ")."
             AddHistoryEntry(sDynValuesCSV, True)
 
