@@ -66,7 +66,7 @@ Partial Public Class Form1
             ' --- write data
 
             ' get total readouts
-            cIrinos.GetDynBytesReceived(cl_Irinos.E_MSC_OPCODES.opcRDM1, ulNoReadouts)
+            If Not cIrinos.GetDynBytesReceived(cl_Irinos.E_MSC_OPCODES.opcRDM1, ulNoReadouts) Then Throw New IOException("no dynamic measurement values could be read")
             ' The received byte count is divided by 4 to get the readout count, e.g. 400 bytes
             ' give 100 readouts.
             ulNoReadouts = ulNoReadouts / 4

@@ -32,6 +32,11 @@ Public Class DynamicTests
         Dim lines As String() = StoreDynValues(form)
         Assert.Equal("T2;T5", lines(0))
         Assert.Equal(Enumerable.Repeat("222;-55", 50), lines.Skip(1))
+
+        ' After disconnecting, the values can no longer be read, and storing says so.
+        form.btnConnect.PerformClick()
+        StoreDynValues(form)
+        Assert.StartsWith("Dynamic measurement: cannot write DynValues.csv", History(form).Last())
     End Sub
 
     <Fact>
