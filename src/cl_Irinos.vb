@@ -118,13 +118,15 @@ Public Class cl_Irinos
         ReDim aucUniqueID(MSC_MAX_UNIQUEID_SIZE)
         Dim ulResult As UInteger = 0
 
-        ' Reset per-connection state: zero command template, no dynamic buffer sizes or handles.
+        ' Reset per-connection state: zero command template, no dynamic buffer sizes, and the
+        ' dynamic buffers of an earlier connection freed.
         For i As Long = 0 To 999
             aucCmd0(i) = 0
         Next
         For i As Long = 0 To 1
             aulDynBytesPerChannel(i) = 0
             For j As Long = 0 To 31
+                If apucValBufDyn(i, j) <> IntPtr.Zero Then Marshal.FreeHGlobal(apucValBufDyn(i, j))
                 apucValBufDyn(i, j) = IntPtr.Zero
             Next
         Next
