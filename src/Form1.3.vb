@@ -1,6 +1,3 @@
-Imports MSC_Dll
-Imports MSC_class
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
