@@ -43,8 +43,7 @@ Partial Public Class Form1
             ' --- build and write channel ID line
 
             Dim channel As Long
-            ' Scans 32 fixed channel slots, so abDynChannelsUsed needs at least 32 entries.
-            For channel = 0 To 31
+            For channel = 0 To N_DYN_CHANNELS_MAX - 1
 
                 If (abDynChannelsUsed(channel)) Then
 

@@ -246,7 +246,7 @@ Partial Public Class Form1
         acbDynProbeUsed(31) = cbDynProbeUsedT32
 
         'enter channel names in combo box
-        For iCh As Long = 0 To 31
+        For iCh As Long = 0 To N_DYN_CHANNELS_MAX - 1
             Me.cbDynPositionTrgChannel.Items.Add(String.Format("T{0}", iCh + 1))
             ' Index iCh in abDynChannelsUsed and acbDynProbeUsed corresponds to channel T(iCh +
             ' 1).
@@ -353,11 +353,11 @@ Partial Public Class Form1
 
     Protected Overrides Sub WndProc(ByRef recWinMessage As System.Windows.Forms.Message)
         Select Case recWinMessage.Msg
-            ' Message 1024 is WM_USER. It is consumed here and never reaches MyBase.WndProc.
-            Case 1024 'is only sent, if notification by windows message is enabled
+            ' WM_USER is consumed here and never reaches MyBase.WndProc.
+            Case cl_Irinos.WM_USER 'is only sent, if notification by windows message is enabled
 
                 ' WParam 10 also clears bTimedOut, and WParam 20 sets it. Any other WParam with
-                ' message 1024 is ignored and is not passed on to the base class.
+                ' WM_USER is ignored and is not passed on to the base class.
                 If recWinMessage.WParam = New IntPtr(10) Then
                     ' Only flags and counters change here, so no control is touched while handling
                     ' the notification.
@@ -408,7 +408,7 @@ Partial Public Class Form1
 
         'Generate channel list and read number of selected channels
         strChannelList = "#1"
-        For iCh As Long = 0 To 31
+        For iCh As Long = 0 To N_DYN_CHANNELS_MAX - 1
             abDynChannelsUsed(iCh) = acbDynProbeUsed(iCh).Checked
             If abDynChannelsUsed(iCh) Then
                 strChannelList &= String.Format(";T{0}", iCh + 1)
@@ -533,7 +533,7 @@ Partial Public Class Form1
 
         'Generate channel list and read number of selected channels
         strChannelList = "#1"
-        For iCh As Long = 0 To 31
+        For iCh As Long = 0 To N_DYN_CHANNELS_MAX - 1
             abDynChannelsUsed(iCh) = acbDynProbeUsed(iCh).Checked
             If abDynChannelsUsed(iCh) Then
                 strChannelList &= String.Format(";T{0}", iCh + 1)

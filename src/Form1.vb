@@ -48,19 +48,19 @@ Partial Public Class Form1
     'Wird vom Windows Form-Designer benötigt.
 
     ' vb-array of labels displaying static measurement values
-    Private albStaticValues(24) As Label
+    Private albStaticValues(N_STATIC_CHANNELS) As Label
 
     ' vb-array of labels displaying the Haedware status when static measurement values are shown
-    Private albHardStat(24) As Label
+    Private albHardStat(N_STATIC_CHANNELS) As Label
 
     ' vb-array of CheckBoxes to show/control the state of the 128 Outputs of the MSC-system
-    Private acbOutputs(128) As CheckBox
+    Private acbOutputs(INOUT_BITS) As CheckBox
 
     ' vb-array of CheckBoxes to reflect wether the appropriate dynamic-probe (i.e. AP or IM) is parallel connected to the corresponding Channel
-    Private acbDynProbeUsed(32) As CheckBox
+    Private acbDynProbeUsed(N_DYN_CHANNELS_MAX) As CheckBox
 
     ' vb-array of bools flagging the Channels which the user has selected for dynamic operation
-    Private abDynChannelsUsed(32) As Boolean
+    Private abDynChannelsUsed(N_DYN_CHANNELS_MAX) As Boolean
 
     ' Flag to tell the GUI that updates of measurement values are available is required
     Private bNewStaticMeasurementValuesAvailable As Boolean = False

@@ -88,22 +88,22 @@ Public Class cl_Irinos
     ''' channels are set up.
     ''' </summary>
     Private pucSndBufferStatic As IntPtr = Marshal.AllocHGlobal(1)
-    Private pucSndBufferBitIO As IntPtr = Marshal.AllocHGlobal(64)
+    Private pucSndBufferBitIO As IntPtr = Marshal.AllocHGlobal(CInt(MSC_BUF_SIZE_BITIO))
     Private pucSndBufferHardStat As IntPtr = Marshal.AllocHGlobal(1)
     ''' <summary>
     ''' Command buffers of 1000 bytes (MSC_BUF_SIZE_WRITECMD). They are zeroed from aucCmd0 before
     ''' every command.
     ''' </summary>
-    Private pucRcvBufferCmd As IntPtr = Marshal.AllocHGlobal(1000)
-    Private pucSndBufferCmd As IntPtr = Marshal.AllocHGlobal(1000)
+    Private pucRcvBufferCmd As IntPtr = Marshal.AllocHGlobal(CInt(MSC_BUF_SIZE_WRITECMD))
+    Private pucSndBufferCmd As IntPtr = Marshal.AllocHGlobal(CInt(MSC_BUF_SIZE_WRITECMD))
     Private pucDummy As IntPtr = Marshal.AllocHGlobal(1)
     ''' <summary>
     ''' VB bounds are upper indexes, so these hold 1001, 3 and 3 x 33 elements. The code uses only
     ''' 0..999, 0..1 and 0..31.
     ''' </summary>
-    Private aucCmd0(1000) As Byte
-    Private aulDynBytesPerChannel(2) As UInteger
-    Private apucValBufDyn(2, 32) As IntPtr
+    Private aucCmd0(MSC_BUF_SIZE_WRITECMD) As Byte
+    Private aulDynBytesPerChannel(MAX_DYNAMIC_MEASUREMENT) As UInteger
+    Private apucValBufDyn(MAX_DYNAMIC_MEASUREMENT, MAX_DYN_CHANNELS) As IntPtr
 
     ''' <summary>
     ''' Opens the last enumerated device (index count - 1) and runs enumerate, info, open, init,
@@ -120,12 +120,12 @@ Public Class cl_Irinos
 
         ' Reset per-connection state: zero command template, no dynamic buffer sizes, and the
         ' dynamic buffers of an earlier connection freed.
-        For i As Long = 0 To 999
+        For i As Long = 0 To MSC_BUF_SIZE_WRITECMD - 1
             aucCmd0(i) = 0
         Next
-        For i As Long = 0 To 1
+        For i As Long = 0 To MAX_DYNAMIC_MEASUREMENT - 1
             aulDynBytesPerChannel(i) = 0
-            For j As Long = 0 To 31
+            For j As Long = 0 To MAX_DYN_CHANNELS - 1
                 If apucValBufDyn(i, j) <> IntPtr.Zero Then Marshal.FreeHGlobal(apucValBufDyn(i, j))
                 apucValBufDyn(i, j) = IntPtr.Zero
             Next
@@ -222,11 +222,11 @@ Public Class cl_Irinos
                     ' Send size capped to the 64-byte buffer, which is zeroed so outputs start
                     ' cleared. Of the 65 array elements only 64 are copied.
                     If ulSendSize > MSC_BUF_SIZE_BITIO Then ulSendSize = MSC_BUF_SIZE_BITIO
-                    ReDim aucBuffer(64)
-                    For i As Long = 0 To 63
+                    ReDim aucBuffer(MSC_BUF_SIZE_BITIO)
+                    For i As Long = 0 To MSC_BUF_SIZE_BITIO - 1
                         aucBuffer(i) = 0
                     Next
-                    Marshal.Copy(aucBuffer, 0, pucSndBufferBitIO, 64)
+                    Marshal.Copy(aucBuffer, 0, pucSndBufferBitIO, MSC_BUF_SIZE_BITIO)
                     If F_MSC_SetupStaticChannel(pDevice, E_MSC_OPCODES.opcBIO, ulSendSize, pucSndBufferBitIO, MSC_BUF_SIZE_BITIO) <> 0 Then
                         bResult = False
                     Else
@@ -296,8 +296,8 @@ Public Class cl_Irinos
         Dim bResult As Boolean = False
         Dim ulSendSize As UInteger = 0
         If eConnStat = E_CONNECT_STATUS.cscCommStarted Then
-            Marshal.Copy(aucCmd0, 0, pucRcvBufferCmd, 1000)
-            Marshal.Copy(aucCmd0, 0, pucSndBufferCmd, 1000)
+            Marshal.Copy(aucCmd0, 0, pucRcvBufferCmd, MSC_BUF_SIZE_WRITECMD)
+            Marshal.Copy(aucCmd0, 0, pucSndBufferCmd, MSC_BUF_SIZE_WRITECMD)
             ulSendSize = CUInt(aucSendData.Length)
             If ulSendSize > MSC_BUF_SIZE_WRITECMD Then ulSendSize = MSC_BUF_SIZE_WRITECMD
             Marshal.Copy(aucSendData, 0, pucSndBufferCmd, CInt(ulSendSize))
@@ -320,9 +320,9 @@ Public Class cl_Irinos
         Dim bResult As Boolean = False
         Dim ulReceiveSize As UInteger = 0
         Dim ulSendSize As UInteger = 0
-        ReDim aucReceiveData(1000)
-        Marshal.Copy(aucCmd0, 0, pucRcvBufferCmd, 1000)
-        Marshal.Copy(aucCmd0, 0, pucSndBufferCmd, 1000)
+        ReDim aucReceiveData(MSC_BUF_SIZE_WRITECMD)
+        Marshal.Copy(aucCmd0, 0, pucRcvBufferCmd, MSC_BUF_SIZE_WRITECMD)
+        Marshal.Copy(aucCmd0, 0, pucSndBufferCmd, MSC_BUF_SIZE_WRITECMD)
         aucSendData = System.Text.Encoding.ASCII.GetBytes(str)
         ulSendSize = CUInt(aucSendData.Length)
         If ulSendSize > MSC_BUF_SIZE_WRITECMD Then ulSendSize = MSC_BUF_SIZE_WRITECMD
@@ -351,10 +351,10 @@ Public Class cl_Irinos
             aulDynBytesPerChannel(ulIndex) = CUInt(ulMaxMeasValues * 4)
             If F_MSC_SetupExtendedDynamicChannel(pDevice, eOpcode, CByte(ulNChannels), 1, pucDummy) = 0 Then
                 bResult = True
-                For i As Long = 0 To 31
+                For i As Long = 0 To MAX_DYN_CHANNELS - 1
                     If apucValBufDyn(ulIndex, i) <> IntPtr.Zero Then Marshal.FreeHGlobal(apucValBufDyn(ulIndex, i))
                 Next
-                For i As Long = 0 To 31
+                For i As Long = 0 To MAX_DYN_CHANNELS - 1
                     apucValBufDyn(ulIndex, i) = Marshal.AllocHGlobal(CInt(ulMaxMeasValues * 4))
                 Next
                 aulDynBytesPerChannel(ulIndex) = CUInt(ulMaxMeasValues * 4)
