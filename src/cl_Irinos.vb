@@ -288,11 +288,11 @@ Public Class cl_Irinos
     End Sub
 
     ''' <summary>
-    ''' Returns a Boolean as Object. Sends at most 1000 bytes with timeout 500. On success
+    ''' Returns True on success. Sends at most 1000 bytes with timeout 500. On success
     ''' pulReceiveSize is clipped to the caller's array length before copying, e.g. 120 received
     ''' into a 100-element array gives 100.
     ''' </summary>
-    Public Function WriteCommand(ByVal eOpcode As E_MSC_OPCODES, ByRef aucSendData() As Byte, ByRef aucReceiveData() As Byte, ByRef pulReceiveSize As UInteger) As Object
+    Public Function WriteCommand(ByVal eOpcode As E_MSC_OPCODES, ByRef aucSendData() As Byte, ByRef aucReceiveData() As Byte, ByRef pulReceiveSize As UInteger) As Boolean
         Dim bResult As Boolean = False
         Dim ulSendSize As UInteger = 0
         If eConnStat = E_CONNECT_STATUS.cscCommStarted Then
@@ -314,7 +314,7 @@ Public Class cl_Irinos
     ''' Sends str as ASCII, where characters outside ASCII become '?'. On success str is replaced by
     ''' the reply and False leaves str unchanged. This method does not check eConnStat.
     ''' </summary>
-    Public Function WriteCommandStr(ByVal eOpcode As E_MSC_OPCODES, ByRef str As String) As Object
+    Public Function WriteCommandStr(ByVal eOpcode As E_MSC_OPCODES, ByRef str As String) As Boolean
         Dim aucSendData() As Byte
         Dim aucReceiveData() As Byte
         Dim bResult As Boolean = False
