@@ -697,9 +697,8 @@ Partial Public Class Form1
         Dim ulBytesReceived As UInt32 = 0
         Dim ulHardStat As UInt32 = 0
         Dim ulNBytesFromMsc As UInt32
-        Dim abStr(0) As [Byte] : abStr(0) = 0
-        Dim abData(3) As [Byte]
-        abData(0) = 0 : abData(1) = 0 : abData(2) = 0 : abData(3) = 0
+        Dim abStr(0) As Byte
+        Dim abData(3) As Byte
 
         'read amount of received data
         If cIrinos.GetDynBytesReceived(cl_Irinos.E_MSC_OPCODES.opcRDM1, ulBytesPerChReceived) Then
