@@ -12,7 +12,7 @@ Partial Public Class Form1
         '    first line: channel IDs,
         '    second line and following: data for each channel associated with the channel ID
 
-        Dim sDynValuesCSV As String
+        Dim sMessage As String
         Dim sFilePath As String
         Dim sbChannels As New StringBuilder
         Dim sbData As New StringBuilder
@@ -96,20 +96,20 @@ Partial Public Class Form1
 
             ioWriteFile.Close()
 
-            sDynValuesCSV = "Dynamic measurement values successfully written to " & sFilePath & "."
-            AddHistoryEntry(sDynValuesCSV, False)
+            sMessage = "Dynamic measurement values successfully written to " & sFilePath & "."
+            AddHistoryEntry(sMessage, False)
 
 
         Catch ex As Exception
 
             If ioWriteFile IsNot Nothing Then ioWriteFile.Close()
-            sDynValuesCSV = "Dynamic measurement: cannot write DynValues.csv (" & ex.Message & ")."
-            AddHistoryEntry(sDynValuesCSV, True)
+            sMessage = "Dynamic measurement: cannot write DynValues.csv (" & ex.Message & ")."
+            AddHistoryEntry(sMessage, True)
 
         End Try
 
         ' Shows the success text or the error text, whichever was set.
-        MessageBox.Show(sDynValuesCSV, "Store dynamic measurement values")
+        MessageBox.Show(sMessage, "Store dynamic measurement values")
 
     End Sub
 

@@ -6,7 +6,7 @@ Partial Public Class Form1
     Private components As System.ComponentModel.IContainer
 
     ' instance of the cl_Irinos class. 
-    ' This is where all the functionality of the msc_l_Dll library used to access the Irinos
+    ' This is where all the functionality of the MscDll library used to access the Irinos
     ' can be found.
     Private cIrinos As cl_Irinos
     ' Here we declare the maximum number of channels to show for the static measurements.
@@ -25,13 +25,13 @@ Partial Public Class Form1
     ' This will give statistical information of the actual number of updates
     ' divided by the number of updates requested.
     ' The variable will be increased with every new measurement value read
-    ' and will be checked and cleared by the "tmrUpdate1_Tick()" function.
+    ' and will be checked and cleared by the "tmrUpdateStatic_Tick()" function.
 
     ' Variable to keep track of the number of bit io updates.
     ' This will give statistical information of the actual number of updates
     ' divided by the number of updates requested.
     ' The variable will be increased with every new measurement value read
-    ' and will be checked and cleared by the "tmrUpdate1_Tick()" function.
+    ' and will be checked and cleared by the "tmrUpdateStatic_Tick()" function.
     ' Variable to keep track of the number of hard status updates requested.
     ' Because the hard status request does not tell more than the status has to be
     ' updated the timer update will try to keep up with the timing. To check, the
