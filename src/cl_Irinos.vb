@@ -35,7 +35,7 @@ Public Class cl_Irinos
     Public Enum E_MSC_OPCODES As Byte
         opcRIV = &H1            ' read information value
         opcRMI = &H3            ' read module information
-        opcRSS = &H5            ' read sensor status
+        opcRSS = &H5            ' read system string
         opcWCC = &H9            ' write current configuration 
         opcRCA = &H10           ' read channel availability
         opcWCA = &H11           ' write channel availability
@@ -43,9 +43,9 @@ Public Class cl_Irinos
         opcWCL = &H22           ' write channel list
         opcRCL = &H23           ' read channel list
         opcAL = &H24            ' add channel
-        opcDT = &H30            ' delete channel
-        opcAT = &H31            ' activation time
-        opcIT = &H32            ' inactivation time
+        opcDT = &H30            ' define trigger
+        opcAT = &H31            ' activate trigger
+        opcIT = &H32            ' inactivate trigger
         opcSP = &H35            ' set passive
         opcRHS = &H38           ' read hardware status
         opcREv = &H39           ' read events
@@ -55,10 +55,10 @@ Public Class cl_Irinos
         opcRS = &H40            ' read static
         opcBIO = &H42           ' bit i/o
         opcRSW = &H44           ' read software status
-        opcDDM1 = &H50          ' define dynamic message 1      get max response values, set # of buffers, get response length
-        opcDDM2 = &H51          ' define dynamic message 2      get max response values, set # of buffers, get response length
-        opcRDM1 = &H60          ' read dynamic flags
-        opcRDM2 = &H61          ' read extended dynamic message
+        opcDDM1 = &H50          ' define dynamic measurement 1  get max response values, set # of buffers, get response length
+        opcDDM2 = &H51          ' define dynamic measurement 2  get max response values, set # of buffers, get response length
+        opcRDM1 = &H60          ' read dynamic measurement 1
+        opcRDM2 = &H61          ' read dynamic measurement 2
         opcRst = &H7E           ' software reset
     End Enum
 
